@@ -313,7 +313,7 @@ Public Class Zalvivio
             print.lblTrDate.Text = "Date :" & Format(Web.Help.Helper.GetDateOnly, "dd/MM/yyyy")
 
             print.lblStore.Text = ToStoreName
-            print.lblStrAddress.Text = Trim(ToStoreAddress1 & ToStoreAddress2 & ToStoreAddress3)
+            print.lblStrAddress.Text = Trim(ToStoreAddress1 & " " & ToStoreAddress2 & " " & ToStoreAddress3)
             If ToTIN <> "" Then
 
                 print.lblDLNo.Text = Trim("TIN Number : " & ToTIN)
