@@ -8,7 +8,7 @@ Imports Npgsql
 ''' <summary>Adds the rows the tests need beside the sample data, in series TT.</summary>
 Public Class TestRows
     Public Sub New()
-        Using connection As New NpgsqlConnection(CType(Fennoren.Web.Help.Helper.GetConnection(), NpgsqlConnection).ConnectionString)
+        Using connection As NpgsqlConnection = CType(Fennoren.Web.Help.Helper.GetConnection(), NpgsqlConnection)
             connection.Open()
             Execute(connection, "DELETE FROM transfers WHERE series = 'TT'")
             Execute(connection, "INSERT INTO stores (storecode, storename) VALUES (3, 'Lake Kiosk') ON CONFLICT DO NOTHING")
