@@ -22,9 +22,9 @@ Namespace Web.Util4TOPrint
         Public Shared Function GetTransferOutCopyHeader4Print(ByVal connection As DbConnection, ByVal params As Hashtable, ByVal formatFnc As String, ByVal qtyFormat As String) As String
             Dim copy As New XElement("TransferOutCopy")
             Using command As DbCommand = TransferCommand(connection, params,
-                    "SELECT t.transferdate, t.validity, t.remarks," &
-                    " (SELECT coalesce(sum(" & LineValue & "), 0) FROM transferlines l WHERE l.transferid = t.id)," &
-                    " (SELECT coalesce(sum(l.quantity * l.mrp), 0) FROM transferlines l WHERE l.transferid = t.id) FROM transfers t", "")
+                    "SELECT t.transferdate, t.validity, t.remarks, sums.total, sums.mrpvalue FROM transfers t CROSS JOIN LATERAL" &
+                    " (SELECT coalesce(sum(" & LineValue & "), 0) AS total, coalesce(sum(l.quantity * l.mrp), 0) AS mrpvalue" &
+                    " FROM transferlines l WHERE l.transferid = t.id) AS sums", "")
                 Using reader As DbDataReader = command.ExecuteReader()
                     If reader.Read() Then
                         copy.Add(New XElement("TransferOut",
