@@ -274,7 +274,6 @@ Public Class Zalvivio
             print.CellExpDate.DataBindings.Add("Text", Dset, "ProductDetail.ExpiryDate")
             print.cellPUnit.DataBindings.Add("Text", Dset, "ProductDetail.PurchaseUnit")
             print.CellQty.DataBindings.Add("Text", Dset, "ProductDetail.Quantity")
-            print.CellNewMrp.DataBindings.Add("Text", Dset, "ProductDetail.MRP")
             print.cellTaxRate.DataBindings.Add("Text", Dset, "ProductDetail.PurchaseTax")
             print.cellAmount.DataBindings.Add("Text", Dset, "ProductDetail.TValue")
 
