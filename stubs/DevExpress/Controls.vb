@@ -100,9 +100,7 @@ Namespace XtraReports.UI
     Public Class XRBindingCollection
         Inherits List(Of XRBinding)
 
-        ''' <summary>A later binding of the same property replaces the earlier one.</summary>
         Public Overloads Sub Add(ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String)
-            RemoveAll(Function(b) b.PropertyName = propertyName)
             Add(New XRBinding(propertyName, dataSource, dataMember))
         End Sub
     End Class
