@@ -51,7 +51,6 @@ Public Class Zalvivio
             'Fnc Code 11 -ShowPrecision - 'ShowPricePrecision
 
             Dim ToSeriesNo As String = Print_TransactionSeries & Print_TransactionNumber
-            Dim StoreInt As Int32 = Print_StoreCode
 
             'Fetch Data from Database using Helper Class
 
@@ -75,10 +74,8 @@ Public Class Zalvivio
 
             Dim result As String = Web.Util4TOPrint.ToPrintHelper.GetTransferOutCopyDetail4Print(Con, param, 0, FormatFnc, PrecisionXtraReport)
 
-            Dim Data As String = result
-
             Dim XML As XDocument
-            XML = XDocument.Parse(Data)
+            XML = XDocument.Parse(result)
 
             Dim resultUnSorted As XDocument
             resultUnSorted = New XDocument
@@ -92,10 +89,6 @@ Public Class Zalvivio
             ' gets bound to the report. An element with no ProductName attribute makes the sort
             ' throw a NullReferenceException.
             resultUnSorted.Root.Add(From el In XML.Root.Elements() Order By el.Attribute("ProductName").Value)
-
-
-            Dim xmlUnSorted = XML.ToString
-            Dim xmlSorted = resultUnSorted.ToString
 
             'Fetch Data from Database using Helper Class
             Dim StoreResult As String = Web.Help.Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Print_StoreCode)
@@ -277,13 +270,13 @@ Public Class Zalvivio
             print.cellTaxRate.DataBindings.Add("Text", Dset, "ProductDetail.PurchaseTax")
             print.cellAmount.DataBindings.Add("Text", Dset, "ProductDetail.TValue")
 
-            Dim fPrecValue As Integer = Web.Help.Helper.GetOptionValue(OptionTypes.Store, OptionCodes.Store.Precision, Convert.ToInt32(StoreInt), Con, Nothing)
+            Dim fPrecValue As Integer = Web.Help.Helper.GetOptionValue(OptionTypes.Store, OptionCodes.Store.Precision, Print_StoreCode, Con, Nothing)
 
             ' The MRP column shows UnitMRP, with its caption, only when both the Precision and
             ' MRPPrecision store options are No. In every other case it shows MRP.
             If fPrecValue = OptionValues.ShowPricePrecision.No Then
 
-                Dim fPrecMRP As Integer = Web.Help.Helper.GetOptionValue(OptionTypes.Store, OptionCodes.Store.MRPPrecision, Convert.ToInt32(StoreInt), Con, Nothing)
+                Dim fPrecMRP As Integer = Web.Help.Helper.GetOptionValue(OptionTypes.Store, OptionCodes.Store.MRPPrecision, Print_StoreCode, Con, Nothing)
 
                 If fPrecMRP = OptionValues.ShowPricePrecision.No Then
                     print.CellMrpcaption.Text = "UnitMRP"
@@ -295,9 +288,6 @@ Public Class Zalvivio
             Else
                 print.CellNewMrp.DataBindings.Add("Text", Dset, "ProductDetail.MRP")
             End If
-
-
-            Dim PrecisionAmount As Integer = Not fPrecValue
 
 
             print.cellTotalQty.DataBindings.Add("Text", Dset, "ProductDetail.Quantity")
