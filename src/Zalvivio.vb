@@ -77,18 +77,18 @@ Public Class Zalvivio
             Dim XML As XDocument
             XML = XDocument.Parse(result)
 
-            Dim resultUnSorted As XDocument
-            resultUnSorted = New XDocument
+            Dim resultSorted As XDocument
+            resultSorted = New XDocument
 
             ' XML.Root already belongs to XML, so adding it here copies it. RemoveNodes then
             ' empties only the copy, leaving XML's lines intact for the sort.
-            resultUnSorted.Add(XML.Root)
-            resultUnSorted.Root.RemoveNodes()
+            resultSorted.Add(XML.Root)
+            resultSorted.Root.RemoveNodes()
 
             ' Each line element is re-added in ProductName order, and this sorted copy is what
             ' gets bound to the report. An element with no ProductName attribute makes the sort
             ' throw a NullReferenceException.
-            resultUnSorted.Root.Add(From el In XML.Root.Elements() Order By el.Attribute("ProductName").Value)
+            resultSorted.Root.Add(From el In XML.Root.Elements() Order By el.Attribute("ProductName").Value)
 
             'Fetch Data from Database using Helper Class
             Dim StoreResult As String = Web.Help.Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Print_StoreCode)
@@ -251,7 +251,7 @@ Public Class Zalvivio
             print.lblToStore.Text = ": " & ToStoreName
 
             Dim Dset As New DataSet("ProductDetail")
-            Dim strrd As New IO.StringReader(resultUnSorted.ToString)
+            Dim strrd As New IO.StringReader(resultSorted.ToString)
             ' The ProductDetail table and its columns are inferred from the sorted XML. The
             ' binding paths below must match the line element and attribute names that the detail
             ' helper returns.
