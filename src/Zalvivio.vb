@@ -36,7 +36,7 @@ Public Class Zalvivio
 
         Try
 
-            Dim ClientName, fromStrAddress1, fromStrAddress2, fromStoreAddress3, fromStoreDLNo, fromStoreName, FromStore, FromTIN, fromStoreLandLine As String
+            Dim ClientName, fromStrAddress1, fromStrAddress2, fromStoreAddress3, fromStoreDLNo, fromStoreName, FromTIN, fromStoreLandLine As String
 
             'Connection
             Con = Web.Help.Helper.GetConnection
@@ -116,8 +116,6 @@ Public Class Zalvivio
 
             ClientName = Shopaid.Data4Sql.Setup.GetClientName(Con)
             fromStoreName = storeNode.Attributes("StoreName").Value
-
-            FromStore = storeNode.Attributes("StoreName").Value
             FromTIN = storeNode.Attributes("TINNumber").Value
             fromStoreDLNo = storeNode.Attributes("DLNumber").Value
 
@@ -149,8 +147,6 @@ Public Class Zalvivio
 
             ToStoreLandLine = ToStorenode.Attributes("LandLine").Value
 
-            Dim StoreName = ToStorenode.Attributes("StoreName").Value
-
             Dim doc As New XmlDocument
             doc.LoadXml(resulthead)
             ' The leading // searches the whole header document. If there is no TransferOut
@@ -169,7 +165,7 @@ Public Class Zalvivio
 
             ' Every line ends in CRLF except the DL Number line, so the cell has no trailing blank
             ' line. Empty parts are skipped so no blank rows appear.
-            sbToStore.Append(StoreName)
+            sbToStore.Append(ToStoreName)
             sbToStore.Append(Chr(13) & Chr(10))
             If ToStoreAddress1 <> "" Then
                 sbToStore.Append(ToStoreAddress1)
@@ -247,7 +243,7 @@ Public Class Zalvivio
             print.lblTODate.Text = " Date" & " : " & node.Attributes("TransferOutDate").Value
 
             print.lblTOSeries.Text = ": " & Print_TransactionSeries
-            print.lblFrmStore.Text = ": " & FromStore
+            print.lblFrmStore.Text = ": " & fromStoreName
             print.lblToStore.Text = ": " & ToStoreName
 
             Dim Dset As New DataSet("ProductDetail")
@@ -293,7 +289,7 @@ Public Class Zalvivio
             print.cellTotalQty.DataBindings.Add("Text", Dset, "ProductDetail.Quantity")
             print.cellTotAmount.Text = node.Attributes("TotalAmount").Value
 
-            print.lblCusName.Text = FromStore
+            print.lblCusName.Text = fromStoreName
             print.lblCusAddress.Text = Trim(fromStrAddress1 & " " & fromStrAddress2 & " " & fromStoreAddress3)
 
             print.lblTrNo.Text = "Transfer Memo No   : " & Print_TransactionNumber
