@@ -153,7 +153,7 @@ Public Class Zalvivio
             ' element, node is Nothing and every attribute read below throws.
             Dim node As XmlNode = doc.DocumentElement.SelectSingleNode("//TransferOutCopy/TransferOut")
 
-            Dim Greetings As String = Web.Help.Helper.GetOptionValue(1, 27, Print_StoreCode, Con, Nothing)
+            Dim Greetings As String = Web.Help.Helper.GetOptionValue(OptionTypes.Store, 27, Print_StoreCode, Con, Nothing)
 
             Dim print As New RTOPrintForZalvivio
 
